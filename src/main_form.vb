@@ -89,7 +89,7 @@ Public Class main_form
         InitNicStats = False
     End Sub
 
-    Public Function BytesConverter(ByVal bytes As Integer) As String
+    Public Function BytesConverter(ByVal bytes As Long) As String
         ''''''''''''''''''''''''''''''''''''''''''''''''''
         ' 1 byte = 8 bits
         ' 1 Kb =  1024 bytes
@@ -132,8 +132,8 @@ Public Class main_form
             ' Static locals are set once, on the first call, and then keep the previous tick's
             ' counters across calls. Timer1 ticks every 1000 ms, so the difference to the current
             ' counters is a per-second rate.
-            Static BytesSent As Integer = IPv4InterfaceStatistics.BytesSent
-            Static BytesReceived As Integer = IPv4InterfaceStatistics.BytesReceived
+            Static BytesSent As Long = IPv4InterfaceStatistics.BytesSent
+            Static BytesReceived As Long = IPv4InterfaceStatistics.BytesReceived
 
             ' After a new adapter is selected, the first tick only records a baseline, so the old
             ' adapter's counters are never subtracted. A drop in the counters is shown as 0 rather
@@ -181,10 +181,11 @@ Public Class main_form
 
 
     Private Sub UpdateExtIpAddr()
+        Dim ExtIp As String = NetworkBW.GetExtIpAddr()
         If ExtIpLabel.InvokeRequired Then
-            Me.Invoke(New MethodInvoker(AddressOf UpdateExtIpAddr))
+            Me.Invoke(New MethodInvoker(Sub() ExtIpLabel.Text = ExtIp))
         Else
-            ExtIpLabel.Text = NetworkBW.GetExtIpAddr()
+            ExtIpLabel.Text = ExtIp
         End If
     End Sub
 
@@ -220,7 +221,7 @@ Public Class main_form
 
             ' The folder has to exist before the echo below can write clients.txt. The Timer1 tick
             ' handler later reads this file.
-            Process.Start("cmd", String.Format("/c {0} ", " mkdir c:\Logs\hotspot"))
+            Process.Start("cmd", String.Format("/c {0} ", " mkdir c:\Logs\hotspot")).WaitForExit()
             Process.Start("cmd", String.Format("/c {0} ", " echo Hello Users :) Click refresh icon to load connected clients,although it auto refreshes > C:\Logs\hotspot\clients.txt"))
 
             ToolTip_maker.SetToolTip(RichTextBox_name, "This field is required.")
@@ -271,9 +272,8 @@ Public Class main_form
 
             Button_Start.Enabled = True
             Button_stop.Enabled = False
-            ' If the file is missing, DeleteFile throws and the label updates below are skipped.
-            ' The buttons have already been toggled by then.
-            My.Computer.FileSystem.DeleteFile("C:\Logs\hotspot\clients.txt")
+            ' The file is missing after an earlier stop; there is then nothing to delete.
+            If My.Computer.FileSystem.FileExists("C:\Logs\hotspot\clients.txt") Then My.Computer.FileSystem.DeleteFile("C:\Logs\hotspot\clients.txt")
 
             Label_Ip_show.Visible = False
             ToolStripStatusLabel1.ForeColor = Drawing.Color.Red
@@ -306,6 +306,9 @@ Public Class main_form
                         Label_sign.Text = "✔"
                         Label_status.Text = "Connected!"
                     Else
+                        Label_sign.ForeColor = Drawing.Color.Red
+                        Label_sign.Text = "❌"
+                        Label_status.ForeColor = Drawing.Color.Red
                         Label_status.Text = "not connected"
                     End If
                 Catch ex As Exception
@@ -363,7 +366,7 @@ Public Class main_form
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Try
             Clients_ListBox.Items.Clear() ' To Stop repeating clients ips in ListBox
-            Process.Start("cmd", String.Format("/c {0} & {1}", "arp -a | findstr -i 192.168.0 | findstr /V 255 | findstr /V 192.168.0.255 > C:\Logs\hotspot\clients.txt", ""))
+            Process.Start("cmd", String.Format("/c {0} & {1}", "arp -a | findstr -i 192.168.0 | findstr /V 255 | findstr /V 192.168.0.255 > C:\Logs\hotspot\clients.txt", "")).WaitForExit()
 
             Dim array() As String = ReadFile("C:\Logs\hotspot\clients.txt")
 

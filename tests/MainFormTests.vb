@@ -52,6 +52,8 @@ Public Class MainFormTests
             Assert.Equal("1.50 MB", form.BytesConverter(1572864))
             Assert.Equal("1024.00 MB", form.BytesConverter(1073741824))
             Assert.Equal("1.50 GB", form.BytesConverter(1610612736))
+            Dim adapterTotal As Long = 3L * 1073741824
+            Assert.Equal("3.00 GB", form.BytesConverter(adapterTotal))
         End Using
     End Sub
 
@@ -153,13 +155,13 @@ Public Class MainFormTests
                 Assert.False(IO.File.Exists(clients))
                 Assert.Equal("Hotspot service stopped...", status.Text)
 
-                ' Without the clients file, DeleteFile throws: the buttons swap, the status stays.
+                ' A second stop finds no clients file and still says stopped.
                 start.PerformClick()
                 Pump(5000, Function() IO.File.ReadAllText(state).Contains("""Started"""))
                 [stop].PerformClick()
                 Pump(5000, Function() IO.File.ReadAllText(state).Contains("""Not started"""))
                 Assert.True(start.Enabled)
-                Assert.StartsWith("Started", status.Text)
+                Assert.Equal("Hotspot service stopped...", status.Text)
             End Using
         Finally
             Environment.SetEnvironmentVariable("NETSH_STATE", Nothing)
@@ -170,6 +172,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub ClientsListReloadsFromFileFromTenthTick()
         Dim clients As String = "C:\Logs\hotspot\clients.txt"
+        Dim arpTable As String = Path.GetTempFileName()
         IO.File.WriteAllLines(clients, {"  192.168.0.12          aa-bb-cc-dd-ee-01     dynamic", "  192.168.0.13          aa-bb-cc-dd-ee-02     dynamic"})
         Try
             Using form As New main_form
@@ -179,8 +182,18 @@ Public Class MainFormTests
                 Assert.Empty(list.Items)
                 Pump(4000, Function() list.Items.Count > 0)
                 Assert.Equal(IO.File.ReadAllLines(clients), list.Items.Cast(Of String))
+
+                ' The refresh picture lists what arp has just written, as cmd sees the same file.
+                Process.Start("ln", "-sfn ""C:\Logs\hotspot\clients.txt"" C:Logshotspotclients.txt").WaitForExit()
+                IO.File.WriteAllText(arpTable, "IP address HW type Flags HW address Mask Device" & vbLf & "192.168.0.14 0x1 0x2 aa:bb:cc:dd:ee:03 * wlan0" & vbLf)
+                Environment.SetEnvironmentVariable("ARP_TABLE", arpTable)
+                GetType(main_form).GetMethod("PictureBox1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
+                Assert.Equal({"  192.168.0.14          aa-bb-cc-dd-ee-03     dynamic"}, list.Items.Cast(Of String))
             End Using
         Finally
+            Environment.SetEnvironmentVariable("ARP_TABLE", Nothing)
+            IO.File.Delete(arpTable)
+            IO.File.Delete("C:Logshotspotclients.txt")
             IO.File.Delete(clients)
         End Try
     End Sub
