@@ -174,8 +174,12 @@ Public Class main_form
     Private Sub OnNetworkAddrChanged_Event(ByVal sender As Object, ByVal e As EventArgs)
         LoadNicComboBox()
         Me.Invoke(New MethodInvoker(Sub()
-                                        Dim ip As String = CType(NICComboBox.SelectedItem, NetworkInterface).GetIPProperties.UnicastAddresses(0).Address.ToString
-                                        Me.IpaddrLabel.Text = ip
+                                        Try
+                                            Dim ip As String = CType(NICComboBox.SelectedItem, NetworkInterface).GetIPProperties.UnicastAddresses(0).Address.ToString
+                                            Me.IpaddrLabel.Text = ip
+                                        Catch ex As Exception
+                                            ' An adapter without an address has none to show.
+                                        End Try
                                     End Sub))
     End Sub
 

@@ -117,6 +117,9 @@ Public Class MainFormTests
             Assert.Matches(amount & "/s$", CType(Find(form, "DownloadLabel"), Label).Text)
             Assert.Matches(amount & "$", CType(Find(form, "TotalUploadLabel"), Label).Text)
             Assert.Matches(amount & "$", CType(Find(form, "TotalDLLabel"), Label).Text)
+
+            ' A change of address reloads the list, whose first adapter may have no address.
+            GetType(main_form).GetMethod("OnNetworkAddrChanged_Event", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
         End Using
     End Sub
 
