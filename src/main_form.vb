@@ -110,8 +110,8 @@ Public Class main_form
             Case Is <= OneKb
                 result = bytes & " Bytes"
             Case Is > OneGb
-                Dim KbSize As Double = (bytes / OneKb) / OneKb / OneKb
-                result = KbSize.ToString("0.00") & " GB"
+                Dim GbSize As Double = (bytes / OneKb) / OneKb / OneKb
+                result = GbSize.ToString("0.00") & " GB"
             Case Is > OneMB
                 Dim MBSize As Double = (bytes / OneKb) / OneKb
                 result = MBSize.ToString("0.00") & " MB"
