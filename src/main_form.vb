@@ -47,8 +47,6 @@ Public Class main_form
     Private Sub LoadNicComboBox()
         Adapters = NetworkInterface.GetAllNetworkInterfaces()
 
-        Dim filter() As NetworkInterfaceType = {NetworkInterfaceType.Ethernet, NetworkInterfaceType.Ppp, NetworkInterfaceType.Wireless80211}
-
         ' NetworkChange events arrive off the UI thread, so the reload is run again on the UI
         ' thread through Invoke before the combo box is touched.
         If NICComboBox.InvokeRequired Then
@@ -120,7 +118,7 @@ Public Class main_form
                 result = KbSize.ToString("0.00") & " KB"
         End Select
 
-        Return result.ToString
+        Return result
 
     End Function
 
@@ -175,8 +173,7 @@ Public Class main_form
         LoadNicComboBox()
         Me.Invoke(New MethodInvoker(Sub()
                                         Try
-                                            Dim ip As String = CType(NICComboBox.SelectedItem, NetworkInterface).GetIPProperties.UnicastAddresses(0).Address.ToString
-                                            Me.IpaddrLabel.Text = ip
+                                            Me.IpaddrLabel.Text = CType(NICComboBox.SelectedItem, NetworkInterface).GetIPProperties.UnicastAddresses(0).Address.ToString
                                         Catch ex As Exception
                                             ' An adapter without an address has none to show.
                                         End Try
